@@ -41,6 +41,7 @@ Public Class SettingsFormTests
     <Fact>
     Public Sub SettingsAreSavedOnCloseAndBackAtTheNextStart()
         Dim Form = ShowSettingsForm()
+        Form.BlockScreenButton.Checked = True
         Form.IntervalText.Text = "25"
         Form.RestIntervalText.Text = "7"
         Form.ShowCountDownCheck.Checked = False

@@ -4,6 +4,8 @@
 set -u
 cd "$(dirname "$0")/.." || exit 2
 dotnet build tests -nologo -v q && dotnet build stubs/QuoteSite -nologo -v q || exit 1
+# The tests save their settings in a folder of their own.
+export XDG_DATA_HOME="$(mktemp -d)"
 mono stubs/QuoteSite/bin/Debug/net48/QuoteSite.exe 8765 &
 site=$!
 for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/8765) 2>/dev/null && break; sleep 0.2; done
@@ -12,4 +14,5 @@ cd tests/bin/Debug/net48 &&
     "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" HaveABreak.Tests.dll -parallel none
 rc=$?
 kill "$site"
+rm -rf "$XDG_DATA_HOME"
 exit $rc
