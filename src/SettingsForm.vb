@@ -37,7 +37,7 @@ Public Class SettingsForm
 
     End Sub
 
-    Public Sub MinizmizedMainForm()
+    Public Sub MinimizeMainForm()
         Call SaveSettings()
         Me.WindowState = FormWindowState.Minimized
         Me.Visible = False
@@ -56,7 +56,7 @@ Public Class SettingsForm
         Call SaveSettings()
 
         If (GlobalVariable.ExitClick) = False Then
-            Call MinizmizedMainForm()
+            Call MinimizeMainForm()
             e.Cancel = True
         End If
     End Sub
@@ -111,7 +111,7 @@ Public Class SettingsForm
     ''' </summary>
     Private Sub SettingsForm_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         If (WindowState = FormWindowState.Minimized) Then
-            Call MinizmizedMainForm()
+            Call MinimizeMainForm()
         End If
     End Sub
 
@@ -146,7 +146,7 @@ Public Class SettingsForm
         Call SaveSettings()
         WorkTimer.Enabled = True
 
-        Call MinizmizedMainForm()
+        Call MinimizeMainForm()
     End Sub
 
     Private Sub ResetButton_Click(sender As Object, e As EventArgs) Handles ResetButton.Click

@@ -96,7 +96,7 @@ Public Class SettingsFormTests
     <Fact>
     Public Sub TrayMenuShowMainScreenBringsTheWindowBack()
         Dim Form = ShowSettingsForm()
-        Form.MinizmizedMainForm()
+        Form.MinimizeMainForm()
 
         Form.ShowMainScreenItem.PerformClick()
         Assert.True(Form.Visible)
