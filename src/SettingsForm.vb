@@ -61,7 +61,7 @@ Public Class SettingsForm
         End If
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub SettingsForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call LoadSettings()
         GlobalVariable.ExitClick = False
         GlobalVariable.StopWatchCount = 0
@@ -97,7 +97,7 @@ Public Class SettingsForm
 
     End Sub
 
-    Private Sub NotifyIcon_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles MainNotifyIcon.MouseDoubleClick
+    Private Sub MainNotifyIcon_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles MainNotifyIcon.MouseDoubleClick
         Call RestoreMainForm()
     End Sub
 
